@@ -1,0 +1,4 @@
+Partial Class FrmCsnFis
+    Inherits DevExpress.XtraEditors.XtraForm
+
+End Class
