@@ -87,11 +87,11 @@ Namespace Obredex.Views
             Me.barManager = barManager
         End Sub
 
-        ''' <summary>Sets the view up as a list: indicator width for the row numbers, no in-place editing when readOnly.</summary>
-        Public Sub ListeAyar(ByVal indicatorWidth As Integer, ByVal readOnly As Boolean)
+        ''' <summary>Sets the view up as a list: indicator width for the row numbers, no in-place editing when sadeceOkunur.</summary>
+        Public Sub ListeAyar(ByVal indicatorWidth As Integer, ByVal sadeceOkunur As Boolean)
             view.IndicatorWidth = indicatorWidth
-            view.OptionsBehavior.Editable = Not readOnly
-            view.OptionsBehavior.ReadOnly = readOnly
+            view.OptionsBehavior.Editable = Not sadeceOkunur
+            view.OptionsBehavior.ReadOnly = sadeceOkunur
         End Sub
 
         ''' <summary>

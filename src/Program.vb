@@ -15,7 +15,13 @@ Public Module Program
         End Select
         ' The program ends when its last window closes, so a screen that the first one opens
         ' (the card form from FrmListCsnKartTip) outlives it.
-        AddHandler Application.Idle, Sub(s, e) If Application.OpenForms.Count = 0 Then Application.ExitThread()
+        Dim bitir As EventHandler = Nothing
+        bitir = Sub(s, e)
+                    If Application.OpenForms.Count > 0 Then Return
+                    RemoveHandler Application.Idle, bitir
+                    Application.ExitThread()
+                End Sub
+        AddHandler Application.Idle, bitir
         ekran.Show()
         Application.Run()
     End Sub

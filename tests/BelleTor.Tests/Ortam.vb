@@ -17,9 +17,9 @@ Public Class Ortam
             Kok = Path.GetDirectoryName(Kok)
         End While
         Dim baglanti = New SqlConnectionStringBuilder(System.Configuration.ConfigurationManager.AppSettings("ConnectionString"))
-        Dim psi As New ProcessStartInfo("dotnet", String.Format("""{0}"" --port {1} --db ""{2}"" --script ""{3}""",
+        Dim psi As New ProcessStartInfo("dotnet", String.Format("""{0}"" --port {1} --script ""{2}""",
             Path.Combine(Kok, "stubs", "SqlServer", "bin", "Debug", "net10.0", "SqlServer.dll"), baglanti.DataSource.Split(","c)(1),
-            Path.Combine(Path.GetTempPath(), "belletor-test.db"), Path.Combine(Kok, "src", "Schema.sql"))) With {
+            Path.Combine(Kok, "src", "Schema.sql"))) With {
             .UseShellExecute = False, .RedirectStandardOutput = True}
         sunucu = Process.Start(psi)
         Dim satir = sunucu.StandardOutput.ReadLine()
@@ -58,30 +58,74 @@ Public Class Ortam
     End Sub
 
     ''' <summary>
-    ''' Answers the next modal window titled baslik, as a user would: presses its button captioned
-    ''' dugme (after hazirla has filled it in). Returns the list that receives each answered title.
+    ''' Answers the next window titled baslik, as a user would: hazirla acts on it, then its button
+    ''' captioned dugme (if any) is pressed. Returns the list that receives the answered title.
     ''' </summary>
     Public Shared Function Cevapla(ByVal baslik As String, ByVal dugme As String, Optional ByVal hazirla As Action(Of Form) = Nothing) As List(Of String)
         Dim cevaplanan As New List(Of String)
         Dim zamanlayici As New Timer With {.Interval = 100}
         AddHandler zamanlayici.Tick,
             Sub()
-                For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
-                    If f.Text <> baslik OrElse Not f.Visible Then Continue For
-                    Dim d = Dugmeler(f).FirstOrDefault(Function(b) b.Text.Replace("&", "") = dugme)
-                    If d Is Nothing Then Continue For
-                    zamanlayici.Stop()
-                    If hazirla IsNot Nothing Then hazirla(f)
-                    cevaplanan.Add(baslik)
-                    d.PerformClick()
-                    Return
-                Next
+                Dim f = Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(o) o.Text = baslik AndAlso o.Visible)
+                If f Is Nothing Then Return
+                Dim d = Dugmeler(f).FirstOrDefault(Function(b) b.Text.Replace("&", "") = dugme)
+                If dugme IsNot Nothing AndAlso d Is Nothing Then Return
+                zamanlayici.Dispose()
+                If hazirla IsNot Nothing Then hazirla(f)
+                cevaplanan.Add(baslik)
+                If d IsNot Nothing Then d.PerformClick()
             End Sub
         zamanlayici.Start()
         Return cevaplanan
     End Function
 
     Public Shared Function Dugmeler(ByVal kap As Control) As IEnumerable(Of Button)
-        Return kap.Controls.Cast(Of Control).SelectMany(Function(c) If(TypeOf c Is Button, {DirectCast(c, Button)}, Dugmeler(c)))
+        Return Tumu(kap).OfType(Of Button)()
+    End Function
+
+    ''' <summary>Every control inside kap, at any depth.</summary>
+    Public Shared Function Tumu(ByVal kap As Control) As List(Of Control)
+        Dim liste As New List(Of Control)
+        For Each c As Control In kap.Controls
+            liste.Add(c)
+            liste.AddRange(Tumu(c))
+        Next
+        Return liste
+    End Function
+
+    ''' <summary>The values of one field in the view's rows, in the order shown.</summary>
+    Public Shared Function Kolon(ByVal view As DevExpress.XtraGrid.Views.Grid.GridView, ByVal alan As String) As String()
+        Return Enumerable.Range(0, view.RowCount).Select(Function(i) Convert.ToString(view.GetRowCellValue(i, alan))).ToArray()
+    End Function
+    ''' <summary>Calls a control's protected On... method, as the user's mouse or key would raise it.</summary>
+    Private Shared Sub Olay(ByVal kontrol As Control, ByVal ad As String, ByVal e As EventArgs)
+        kontrol.GetType().GetMethod(ad, Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(kontrol, {e})
+    End Sub
+
+    Private Shared Function Izgara(ByVal grid As DevExpress.XtraGrid.GridControl) As DataGridView
+        Return grid.Controls.OfType(Of DataGridView)().Single()
+    End Function
+
+    Public Shared Sub CiftTikla(ByVal grid As DevExpress.XtraGrid.GridControl)
+        Olay(Izgara(grid), "OnDoubleClick", EventArgs.Empty)
+    End Sub
+
+    ''' <summary>Presses a key in the grid, or in the editor's text box.</summary>
+    Public Shared Sub TusBas(ByVal kontrol As Control, ByVal tus As Keys)
+        Dim hedef = If(TypeOf kontrol Is DevExpress.XtraGrid.GridControl, Izgara(kontrol), Tumu(kontrol).OfType(Of TextBox)().First())
+        Olay(hedef, "OnKeyDown", New KeyEventArgs(tus))
+    End Sub
+
+    ''' <summary>Ticks a row's box in a CheckBoxRowSelect grid.</summary>
+    Public Shared Sub Isaretle(ByVal view As DevExpress.XtraGrid.Views.Grid.GridView, ByVal satir As Integer)
+        Dim tablo = Izgara(view.GridControl)
+        Olay(tablo, "OnCellClick", New DataGridViewCellEventArgs(tablo.Columns.OfType(Of DataGridViewCheckBoxColumn)().First().Index, satir))
+    End Sub
+
+    ''' <summary>The row headers' texts, as painted.</summary>
+    Public Shared Function Gostergeler(ByVal grid As DevExpress.XtraGrid.GridControl) As String()
+        Dim tablo = Izgara(grid)
+        tablo.Refresh()
+        Return tablo.Rows.Cast(Of DataGridViewRow)().Select(Function(r) Convert.ToString(r.HeaderCell.Value)).ToArray()
     End Function
 End Class

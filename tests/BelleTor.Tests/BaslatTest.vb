@@ -1,0 +1,42 @@
+Imports BelleTor
+
+''' <summary>Job 1 and 13: the start opens the screen its first argument names, with the .config's settings.</summary>
+Public Class BaslatTest
+    <Test>
+    Public Sub HerEkranAdiKendiEkraniniAcar()
+        For Each ad In {"FrmListCsnFis", "FrmListCsnKart", "FrmListCsnKartTip", "FrmCsnFis", Nothing}
+            Dim acilan As Form = Nothing
+            Dim zamanlayici As New Timer With {.Interval = 300}
+            AddHandler zamanlayici.Tick,
+                Sub()
+                    zamanlayici.Stop()
+                    acilan = Application.OpenForms(0)
+                    acilan.Close()
+                End Sub
+            zamanlayici.Start()
+            Program.Main(If(ad Is Nothing, {}, {ad}))
+            zamanlayici.Dispose()
+            Assert.AreEqual(If(ad, "FrmListCsnFis"), acilan.GetType().Name)
+        Next
+        Assert.AreEqual("BELLETOR", ObredexCommon.Islemler.SirketName)
+        Assert.AreEqual("TEST", ObredexCommon.Islemler.KulKod)
+        StringAssert.Contains("14331", ObredexCommon.Islemler.Command.Connection.ConnectionString)
+    End Sub
+
+    <Test>
+    Public Sub FisFormuAlanlariBarlariVeSekmeleriyleAcilir()
+        Using frm As New FrmCsnFis
+            frm.Show()
+            Ortam.Bekle()
+            Dim kontroller = Ortam.Tumu(frm)
+            For Each alan In {"CSNFISREFNO", "CSNFISKARTKOD", "CSNFISPOZKOD", "CSNFISDOVKOD", "CSNFISACIKLAMA1"}
+                Assert.IsTrue(kontroller.Any(Function(c) c.Name = alan), alan)
+            Next
+            Dim sekmeler = kontroller.OfType(Of DevExpress.XtraTab.XtraTabControl)().First(Function(t) t.Name = "XtraTabControl1")
+            CollectionAssert.IsSubsetOf({"Fiş Bilgileri", "Ek Bilgiler", "Diğer Bilgiler", "Düzenleme", "Peşinat/Döviz Bilgileri", "Bağlantılar", "Döküman"},
+                                        sekmeler.TabPages.Cast(Of TabPage)().Select(Function(p) p.Text).ToList())
+            Dim barlar = kontroller.OfType(Of ToolStrip)().SelectMany(Function(t) t.Items.Cast(Of ToolStripItem)()).Select(Function(i) i.Text).ToList()
+            Assert.IsNotEmpty(barlar)
+        End Using
+    End Sub
+End Class
