@@ -24,6 +24,29 @@ Namespace DevExpress.XtraGrid
     End Class
 
     ''' <summary>
+    ''' The DataGridView inside a GridControl. A handler may close (and so dispose) the form while the
+    ''' grid is still handling the double click or key; the grid's own work after the event then has
+    ''' nothing left to act on and is skipped.
+    ''' </summary>
+    Friend Class Surface
+        Inherits DataGridView
+
+        Protected Overrides Sub OnDoubleClick(e As EventArgs)
+            Try
+                MyBase.OnDoubleClick(e)
+            Catch ex As ObjectDisposedException When IsDisposed
+            End Try
+        End Sub
+
+        Protected Overrides Sub OnKeyDown(e As KeyEventArgs)
+            Try
+                MyBase.OnKeyDown(e)
+            Catch ex As ObjectDisposedException When IsDisposed
+            End Try
+        End Sub
+    End Class
+
+    ''' <summary>
     ''' Hosts a DataGridView (Controls(0)) that MainView fills. The DataGridView's KeyDown and DoubleClick
     ''' are raised as this control's KeyDown and DoubleClick.
     ''' </summary>
@@ -31,7 +54,7 @@ Namespace DevExpress.XtraGrid
         Inherits Control
         Implements ISupportInitialize
         Public Const InvalidRowHandle As Integer = Integer.MinValue
-        Friend ReadOnly Grid As New DataGridView With {
+        Friend ReadOnly Grid As New Surface With {
             .Dock = DockStyle.Fill, .AutoGenerateColumns = False, .AllowUserToAddRows = False, .AllowUserToDeleteRows = False,
             .SelectionMode = DataGridViewSelectionMode.FullRowSelect, .MultiSelect = False, .BackgroundColor = SystemColors.Window,
             .EditMode = DataGridViewEditMode.EditOnKeystrokeOrF2, .AllowUserToResizeRows = False}
@@ -352,9 +375,10 @@ Namespace DevExpress.XtraGrid.Views.Grid
     ''' </summary>
     Public Class GridView
         Inherits BaseView
+        Private Const NoRow As Integer = XtraGrid.GridControl.InvalidRowHandle
         Private _rows As DataView
         Private _sort As String = ""
-        Private _focused As Integer = GridControl.InvalidRowHandle
+        Private _focused As Integer = NoRow
         Private _focusedRow As DataRow
         Private ReadOnly _ticked As New HashSet(Of DataRow)
         Private _checkColumn As DataGridViewCheckBoxColumn
@@ -413,7 +437,7 @@ Namespace DevExpress.XtraGrid.Views.Grid
                 Return _focused
             End Get
             Set(value As Integer)
-                If value >= RowCount Then value = If(RowCount > 0, RowCount - 1, GridControl.InvalidRowHandle)
+                If value >= RowCount Then value = If(RowCount > 0, RowCount - 1, NoRow)
                 SetFocus(value)
             End Set
         End Property
@@ -496,7 +520,7 @@ Namespace DevExpress.XtraGrid.Views.Grid
             Finally
                 _busy = False
             End Try
-            SetFocus(If(RowCount > 0, 0, GridControl.InvalidRowHandle))
+            SetFocus(If(RowCount > 0, 0, NoRow))
         End Sub
 
         ''' <summary>Makes the DataGridView columns for Columns (after a tick-box column in CheckBoxRowSelect mode).</summary>
