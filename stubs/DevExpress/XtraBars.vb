@@ -180,7 +180,7 @@ Namespace DevExpress.XtraBars
 
     ''' <summary>
     ''' Shows each bar as a ToolStrip: in the dock control on the bar's side (or straight on Form), or in
-    ''' its StandaloneBarDockControl. Items' ItemShortcut keys click them while the form has focus.
+    ''' its StandaloneBarDockControl.
     ''' </summary>
     Public Class BarManager
         Inherits Component
@@ -212,24 +212,8 @@ Namespace DevExpress.XtraBars
                 AddHandler value.HandleCreated, Sub(s, e)
                                                     If Not _built Then Build()
                                                 End Sub
-                Dim f = TryCast(value, Form)
-                If f IsNot Nothing Then
-                    f.KeyPreview = True
-                    AddHandler f.KeyDown, AddressOf FormKeyDown
-                End If
             End Set
         End Property
-
-        Private Sub FormKeyDown(sender As Object, e As KeyEventArgs)
-            For Each item In Items
-                If item.ItemShortcut IsNot Nothing AndAlso item.ItemShortcut.Key <> Keys.None AndAlso item.ItemShortcut.Key = e.KeyData AndAlso item.Enabled Then
-                    e.Handled = True
-                    e.SuppressKeyPress = True
-                    item.PerformClick()
-                    Return
-                End If
-            Next
-        End Sub
 
         ''' <summary>(Re)creates the ToolStrips for all bars.</summary>
         Private Sub Build()

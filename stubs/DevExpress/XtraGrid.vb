@@ -71,7 +71,6 @@ Namespace DevExpress.XtraGrid
             AddHandler Grid.CellFormatting, Sub(s, e) View?.OnCellFormatting(e)
             AddHandler Grid.RowPrePaint, Sub(s, e) View?.OnRowPrePaint(e)
             AddHandler Grid.CellClick, Sub(s, e) View?.OnCellClick(e)
-            AddHandler Grid.ColumnHeaderMouseClick, Sub(s, e) View?.OnColumnHeaderClick(e)
             AddHandler Grid.CellValueChanged, Sub(s, e) View?.OnCellValueChanged(e)
             AddHandler Grid.CellBeginEdit, Sub(s, e) View?.OnCellBeginEdit(e)
             AddHandler Grid.ColumnWidthChanged, Sub(s, e) TryCast(e.Column.Tag, GridColumn)?.SetWidthFromGrid(e.Column.Width)
@@ -685,19 +684,6 @@ Namespace DevExpress.XtraGrid.Views.Grid
             If row Is Nothing Then Return
             If Not _ticked.Remove(row) Then _ticked.Add(row)
             Ui.InvalidateRow(e.RowIndex)
-        End Sub
-
-        ' A click on the tick column's header ticks all rows, or none when all were ticked.
-        Friend Sub OnColumnHeaderClick(e As DataGridViewCellMouseEventArgs)
-            If _checkColumn Is Nothing OrElse e.ColumnIndex <> _checkColumn.Index Then Return
-            If _ticked.Count = RowCount Then
-                _ticked.Clear()
-            Else
-                For i = 0 To RowCount - 1
-                    _ticked.Add(RowAt(i))
-                Next
-            End If
-            Ui.Invalidate()
         End Sub
 
         ' Setting a tick cell's Value (as a test may) ticks or unticks the row too.

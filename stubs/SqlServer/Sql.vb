@@ -66,13 +66,10 @@ Public Module Sql
     Function Translate(tsql As String) As List(Of String)
         Dim lits As New List(Of String)
         Dim code = Protect(tsql, lits)
-        ' Table hints such as WITH(NOLOCK) / WITH (NOLOCK, ROWLOCK).
-        code = Regex.Replace(code, "\bWITH\s*\(\s*(?:NOLOCK|READUNCOMMITTED|ROWLOCK|UPDLOCK|HOLDLOCK|READPAST|NOWAIT|TABLOCK)(?:\s*,\s*\w+)*\s*\)", " ", RegexOptions.IgnoreCase)
-        ' database..TABLE, database.dbo.TABLE, dbo.TABLE: the company database is the one SQLite database.
-        code = Regex.Replace(code, "(?<![\w\].])(?:\[[^\]]+\]|[A-Za-z_]\w*)\.(?:\[?dbo\]?)?\.(?=[\[A-Za-z_])", "", RegexOptions.IgnoreCase)
-        code = Regex.Replace(code, "(?<![\w\].])\[?dbo\]?\.(?=[\[A-Za-z_])", "", RegexOptions.IgnoreCase)
-        code = Regex.Replace(code, "\bISNULL\s*\(", "IFNULL(", RegexOptions.IgnoreCase)
-        code = Regex.Replace(code, "\bGETDATE\s*\(\s*\)", "datetime('now','localtime')", RegexOptions.IgnoreCase)
+        ' Table hints: WITH(NOLOCK) / WITH (NOLOCK).
+        code = Regex.Replace(code, "\bWITH\s*\(\s*NOLOCK\s*\)", " ", RegexOptions.IgnoreCase)
+        ' database..TABLE: the company database is the one SQLite database.
+        code = Regex.Replace(code, "(?<![\w\].])(?:\[[^\]]+\]|[A-Za-z_]\w*)\.\.(?=[\[A-Za-z_])", "")
         code = AliasEquals(code, lits)
         code = DateAdd(code)
         Dim result As New List(Of String)
@@ -83,7 +80,7 @@ Public Module Sql
     End Function
 
     ''' <summary>Replaces string literals by numbered placeholders and drops comments, so the
-    ''' rewrites below never touch literal text. An N before a literal is dropped.</summary>
+    ''' rewrites below never touch literal text.</summary>
     Private Function Protect(s As String, lits As List(Of String)) As String
         Dim sb As New StringBuilder
         Dim i = 0
@@ -98,10 +95,6 @@ Public Module Sql
                     End If
                     j += 1
                 End While
-                If sb.Length > 0 AndAlso (sb(sb.Length - 1) = "N"c OrElse sb(sb.Length - 1) = "n"c) AndAlso
-                   (sb.Length = 1 OrElse Not (Char.IsLetterOrDigit(sb(sb.Length - 2)) OrElse sb(sb.Length - 2) = "_"c)) Then
-                    sb.Length -= 1
-                End If
                 lits.Add(s.Substring(i, Math.Min(j + 1, s.Length) - i))
                 sb.Append(Lq).Append(lits.Count - 1).Append(Rq)
                 i = j + 1
@@ -164,7 +157,7 @@ Public Module Sql
         Loop
     End Function
 
-    ''' <summary>DATEADD(unit, n, date) becomes datetime(date, (n) || ' days') and the like.</summary>
+    ''' <summary>DATEADD(DAY, n, date) becomes datetime(date, (n) || ' days').</summary>
     Private Function DateAdd(code As String) As String
         Do
             Dim ms = Regex.Matches(code, "\bDATEADD\s*\(", RegexOptions.IgnoreCase)
@@ -178,21 +171,8 @@ Public Module Sql
                 p = e + 1
                 If e >= code.Length OrElse code(e) <> ","c Then Exit Do
             Loop
-            If args.Count <> 3 Then Throw New Exception("DATEADD needs three arguments")
-            Dim n = "(" & args(1) & ")"
-            Dim unit As String
-            Select Case args(0).ToUpperInvariant()
-                Case "DAY", "DD", "D", "DAYOFYEAR", "DY", "Y", "WEEKDAY", "DW", "W" : unit = "days"
-                Case "WEEK", "WK", "WW" : unit = "days" : n = "(" & n & "*7)"
-                Case "MONTH", "MM", "M" : unit = "months"
-                Case "QUARTER", "QQ", "Q" : unit = "months" : n = "(" & n & "*3)"
-                Case "YEAR", "YY", "YYYY" : unit = "years"
-                Case "HOUR", "HH" : unit = "hours"
-                Case "MINUTE", "MI", "N" : unit = "minutes"
-                Case "SECOND", "SS", "S" : unit = "seconds"
-                Case Else : Throw New Exception("DATEADD unit not supported: " & args(0))
-            End Select
-            code = code.Substring(0, m.Index) & "datetime(" & args(2) & ", " & n & " || ' " & unit & "')" & code.Substring(Math.Min(p, code.Length))
+            If args.Count <> 3 OrElse Not args(0).Equals("DAY", StringComparison.OrdinalIgnoreCase) Then Throw New Exception("only DATEADD(DAY, n, date) is supported")
+            code = code.Substring(0, m.Index) & "datetime(" & args(2) & ", (" & args(1) & ") || ' days')" & code.Substring(Math.Min(p, code.Length))
         Loop
     End Function
 
@@ -240,8 +220,6 @@ Public Module Sql
                 Return results
             End Try
             For Each stmt In statements
-                ' Session settings, USE and transaction words have no meaning here.
-                If Regex.IsMatch(stmt, "^\s*(SET|USE|PRINT|BEGIN\s+TRAN|COMMIT|ROLLBACK)\b", RegexOptions.IgnoreCase) Then Continue For
                 Dim r As New StatementResult
                 results.Add(r)
                 Try
