@@ -22,6 +22,7 @@ Public Class DisaVerYazdirTest
     Public Sub DisaVerGorunenKolonVeSatirlariYazar()
         Dim dosya = Path.Combine(Path.GetTempPath(), "belletor-kart.csv")
         File.Delete(dosya)
+        Ortam.Sql("UPDATE CSNKART SET CSKASILBORCLU = 'A;""B""' WHERE CSKPORTFOYNO = 'K1'")
         Using frm As New FrmListCsnKart
             frm.Show()
             Ortam.Bekle()
@@ -35,6 +36,7 @@ Public Class DisaVerYazdirTest
             StringAssert.StartsWith("K2;", satirlar(1))
             StringAssert.Contains("Çağlar Işık", satirlar(1))
             StringAssert.StartsWith("K1;", satirlar(2))
+            StringAssert.Contains(";""A;""""B"""""";", satirlar(2))
         End Using
         dosya = Path.Combine(Path.GetTempPath(), "belletor-fis.csv")
         Using frm As New FrmListCsnFis
@@ -68,12 +70,13 @@ Public Class DisaVerYazdirTest
             Dim baski = Application.OpenForms.OfType(Of FrmListDizaynTip)().Single()
             Assert.AreEqual({"F2"}, baski.Satirlar.Where(Function(s) s.StartsWith("CSNFISREFNO:")).Select(Function(s) s.Substring(13)).ToArray())
             baski.Close()
+            frm.GridColumn2.Visible = False
             Ortam.Isaretle(frm.GridViewCekList, 0)
             Ortam.Isaretle(frm.GridViewCekList, 2)
             frm.BarButtonItem1.PerformClick()
             baski = Application.OpenForms.OfType(Of FrmListDizaynTip)().Single()
             Assert.AreEqual({"F3", "F1"}, baski.Satirlar.Where(Function(s) s.StartsWith("CSNFISREFNO:")).Select(Function(s) s.Substring(13)).ToArray())
-            Assert.IsFalse(baski.Satirlar.Any(Function(s) s.StartsWith("CSNFISTIPI:")), "yalnız görünen kolonlar")
+            Assert.IsFalse(baski.Satirlar.Any(Function(s) s.StartsWith("CSNFISKARTKOD:")), "yalnız görünen kolonlar")
             baski.Close()
         End Using
     End Sub

@@ -104,4 +104,22 @@ Public Class KartListesiTest
             Assert.AreEqual(0, frm.GridView2.RowCount)
         End Using
     End Sub
+    <Test>
+    Public Sub SorguHatasiBildirilir_ListelerAcikKalir()
+        Ortam.Sql("ALTER TABLE CSNKART RENAME TO CSNKART_YOK; ALTER TABLE CSNFIS RENAME TO CSNFIS_YOK")
+        Try
+            Using kart As New FrmListCsnKart, fis As New FrmListCsnFis
+                Dim hatalar = {Ortam.Cevapla("Listeleme Hatası", "OK"), Ortam.Cevapla(ObredexCommon.Islemler.ApplicationName, "OK")}
+                kart.Show()
+                fis.Show()
+                Ortam.Bekle(500)
+                Assert.AreEqual({"Listeleme Hatası"}, hatalar(0))
+                Assert.AreEqual({ObredexCommon.Islemler.ApplicationName}, hatalar(1))
+                Assert.IsTrue(kart.filtreleButton.Enabled)
+                Assert.AreEqual(0, kart.GridView2.RowCount)
+            End Using
+        Finally
+            Ortam.Sql("ALTER TABLE CSNKART_YOK RENAME TO CSNKART; ALTER TABLE CSNFIS_YOK RENAME TO CSNFIS")
+        End Try
+    End Sub
 End Class

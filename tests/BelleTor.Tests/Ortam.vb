@@ -58,22 +58,31 @@ Public Class Ortam
     End Sub
 
     ''' <summary>
-    ''' Answers the next window titled baslik, as a user would: hazirla acts on it, then its button
-    ''' captioned dugme (if any) is pressed. Returns the list that receives the answered title.
+    ''' Answers the next window titled baslik, as a user would: hazirla acts on it once, then its
+    ''' button captioned dugme (if any) is pressed, again if the window was not ready for it, until
+    ''' the window is gone. Returns the list that receives the answered title.
     ''' </summary>
     Public Shared Function Cevapla(ByVal baslik As String, ByVal dugme As String, Optional ByVal hazirla As Action(Of Form) = Nothing) As List(Of String)
         Dim cevaplanan As New List(Of String)
+        Dim mesgul = False
         Dim zamanlayici As New Timer With {.Interval = 100}
         AddHandler zamanlayici.Tick,
             Sub()
+                If mesgul Then Return
                 Dim f = Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(o) o.Text = baslik AndAlso o.Visible)
-                If f Is Nothing Then Return
+                If f Is Nothing Then
+                    If cevaplanan.Count > 0 Then zamanlayici.Dispose()
+                    Return
+                End If
                 Dim d = Dugmeler(f).FirstOrDefault(Function(b) b.Text.Replace("&", "") = dugme)
                 If dugme IsNot Nothing AndAlso d Is Nothing Then Return
-                zamanlayici.Dispose()
-                If hazirla IsNot Nothing Then hazirla(f)
-                cevaplanan.Add(baslik)
+                mesgul = True
+                If cevaplanan.Count = 0 Then
+                    cevaplanan.Add(baslik)
+                    If hazirla IsNot Nothing Then hazirla(f)
+                End If
                 If d IsNot Nothing Then d.PerformClick()
+                mesgul = False
             End Sub
         zamanlayici.Start()
         Return cevaplanan
