@@ -12,7 +12,9 @@ Public Class FrmListDizaynTip
 
     Public ReadOnly Satirlar As New List(Of String)
     Private ReadOnly Belge As New Printing.PrintDocument
-    Private ReadOnly Onizleme As New PrintPreviewControl With {.Dock = DockStyle.Fill, .Zoom = 1}
+    ' The preview is drawn by the same routine as the printed pages, so it needs no printer.
+    Private ReadOnly Onizleme As New Panel With {.Dock = DockStyle.Fill, .AutoScroll = True, .BackColor = Color.Gray}
+    Private ReadOnly Kagit As New Panel With {.Location = New Point(10, 10), .BackColor = Color.White}
     Private WithEvents btnYazdir As New SimpleButton With {.Text = "Yazdır", .Dock = DockStyle.Bottom}
     Private ReadOnly Msg As New Obredex.Editors.Messages(Islemler.ApplicationName)
     Private siradaki As Integer
@@ -23,7 +25,7 @@ Public Class FrmListDizaynTip
 
     Public Sub New(ByVal modul As Moduller, ByVal kod1 As String, ByVal kod2 As String, ByVal kod3 As String, ByVal table As DataTable, ByVal keyField As String)
         Text = "Yazdır"
-        ClientSize = New Size(700, 800)
+        ClientSize = New Size(870, 800)
         Try
             If table Is Nothing AndAlso modul = Moduller.ÇekSenetKartı Then
                 table = Kart(kod1)
@@ -43,7 +45,9 @@ Public Class FrmListDizaynTip
         End Try
         AddHandler Belge.BeginPrint, Sub() siradaki = 0
         AddHandler Belge.PrintPage, AddressOf Sayfa
-        Onizleme.Document = Belge
+        Kagit.Size = New Size(827, Math.Max(1169, Satirlar.Count * Font.Height + 100))
+        AddHandler Kagit.Paint, Sub(s, e) Yaz(e.Graphics, New Rectangle(50, 50, 727, Kagit.Height - 100), 0)
+        Onizleme.Controls.Add(Kagit)
         Controls.AddRange({Onizleme, btnYazdir})
     End Sub
 
@@ -59,14 +63,20 @@ Public Class FrmListDizaynTip
     End Function
 
     Private Sub Sayfa(sender As Object, e As Printing.PrintPageEventArgs)
-        Dim y As Single = e.MarginBounds.Top
-        While siradaki < Satirlar.Count AndAlso y + Font.Height <= e.MarginBounds.Bottom
-            e.Graphics.DrawString(Satirlar(siradaki), Font, Brushes.Black, e.MarginBounds.Left, y)
-            y += Font.Height
-            siradaki += 1
-        End While
+        siradaki = Yaz(e.Graphics, e.MarginBounds, siradaki)
         e.HasMorePages = siradaki < Satirlar.Count
     End Sub
+
+    ''' <summary>Writes the lines from ilk on while they fit in alan; returns the first one left.</summary>
+    Private Function Yaz(ByVal g As Graphics, ByVal alan As Rectangle, ByVal ilk As Integer) As Integer
+        Dim y As Single = alan.Top
+        While ilk < Satirlar.Count AndAlso y + Font.Height <= alan.Bottom
+            g.DrawString(Satirlar(ilk), Font, Brushes.Black, alan.Left, y)
+            y += Font.Height
+            ilk += 1
+        End While
+        Return ilk
+    End Function
 
     Private Sub btnYazdir_Click(sender As Object, e As EventArgs) Handles btnYazdir.Click
         Try

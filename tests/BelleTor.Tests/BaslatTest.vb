@@ -5,18 +5,25 @@ Public Class BaslatTest
     <Test>
     Public Sub HerEkranAdiKendiEkraniniAcar()
         For Each ad In {"FrmListCsnFis", "FrmListCsnKart", "FrmListCsnKartTip", "FrmCsnFis", Nothing}
-            Dim acilan As Form = Nothing
+            ' The chooser begins a card and closes; the program goes on with the card form.
+            Dim acilanlar As New List(Of Form)
             Dim zamanlayici As New Timer With {.Interval = 300}
             AddHandler zamanlayici.Tick,
                 Sub()
-                    zamanlayici.Stop()
-                    acilan = Application.OpenForms(0)
-                    acilan.Close()
+                    Dim acik = Application.OpenForms(0)
+                    acilanlar.Add(acik)
+                    If TypeOf acik Is FrmListCsnKartTip Then
+                        Ortam.Dugmeler(acik).First(Function(b) b.Text = "Müşteri Çek Kartı").PerformClick()
+                    Else
+                        zamanlayici.Stop()
+                        acik.Close()
+                    End If
                 End Sub
             zamanlayici.Start()
             Program.Main(If(ad Is Nothing, {}, {ad}))
             zamanlayici.Dispose()
-            Assert.AreEqual(If(ad, "FrmListCsnFis"), acilan.GetType().Name)
+            Assert.AreEqual(If(ad, "FrmListCsnFis"), acilanlar(0).GetType().Name)
+            If ad = "FrmListCsnKartTip" Then Assert.IsInstanceOf(Of FrmCsnKart)(acilanlar(1))
         Next
         Assert.AreEqual("BELLETOR", ObredexCommon.Islemler.SirketName)
         Assert.AreEqual("TEST", ObredexCommon.Islemler.KulKod)
