@@ -293,10 +293,6 @@ Namespace DevExpress.XtraEditors
 
         Private Sub BoxKeyDown(sender As Object, e As KeyEventArgs)
             OnKeyDown(e)
-            If e.KeyCode = Keys.Enter AndAlso EnterMoveNextControl AndAlso Not e.Handled AndAlso Not e.SuppressKeyPress Then
-                e.SuppressKeyPress = True
-                Parent?.SelectNextControl(Me, True, True, True, True)
-            End If
         End Sub
 
         Protected Overridable Sub ApplyProperties()
@@ -550,19 +546,6 @@ Namespace DevExpress.XtraEditors
             End Set
         End Property
 
-        Public Property EditValue As Object
-            Get
-                Return If(_index >= 0, Properties.Items(_index).Value, Nothing)
-            End Get
-            Set(v As Object)
-                Dim found = -1
-                For i = 0 To Properties.Items.Count - 1
-                    If Equals(Properties.Items(i).Value, v) Then found = i : Exit For
-                Next
-                SelectedIndex = found
-            End Set
-        End Property
-
         Private Sub ShowSelection()
             _showing = True
             For i = 0 To _buttons.Count - 1
@@ -611,28 +594,8 @@ Namespace DevExpress.XtraEditors
         Private Sub New()
         End Sub
 
-        Public Shared Function Show(text As String) As DialogResult
-            Return MessageBox.Show(text)
-        End Function
-
-        Public Shared Function Show(text As String, caption As String) As DialogResult
-            Return MessageBox.Show(text, caption)
-        End Function
-
-        Public Shared Function Show(text As String, caption As String, buttons As MessageBoxButtons) As DialogResult
-            Return MessageBox.Show(text, caption, buttons)
-        End Function
-
         Public Shared Function Show(text As String, caption As String, buttons As MessageBoxButtons, icon As MessageBoxIcon) As DialogResult
             Return MessageBox.Show(text, caption, buttons, icon)
-        End Function
-
-        Public Shared Function Show(text As String, caption As String, buttons As MessageBoxButtons, icon As MessageBoxIcon, defaultButton As MessageBoxDefaultButton) As DialogResult
-            Return MessageBox.Show(text, caption, buttons, icon, defaultButton)
-        End Function
-
-        Public Shared Function Show(owner As IWin32Window, text As String, caption As String, buttons As MessageBoxButtons, icon As MessageBoxIcon) As DialogResult
-            Return MessageBox.Show(owner, text, caption, buttons, icon)
         End Function
     End Class
 End Namespace

@@ -71,7 +71,6 @@ Namespace DevExpress.XtraGrid
             AddHandler Grid.CellFormatting, Sub(s, e) View?.OnCellFormatting(e)
             AddHandler Grid.RowPrePaint, Sub(s, e) View?.OnRowPrePaint(e)
             AddHandler Grid.CellClick, Sub(s, e) View?.OnCellClick(e)
-            AddHandler Grid.CellValueChanged, Sub(s, e) View?.OnCellValueChanged(e)
             AddHandler Grid.CellBeginEdit, Sub(s, e) View?.OnCellBeginEdit(e)
             AddHandler Grid.ColumnWidthChanged, Sub(s, e) TryCast(e.Column.Tag, GridColumn)?.SetWidthFromGrid(e.Column.Width)
             SetBounds(0, 0, 400, 200)
@@ -461,32 +460,16 @@ Namespace DevExpress.XtraGrid.Views.Grid
             Return GetRowCellValue(_focused, fieldName)
         End Function
 
-        Public Function GetFocusedRowCellValue(column As GridColumn) As Object
-            Return GetRowCellValue(_focused, column)
-        End Function
-
         ''' <summary>The text the cell shows, formatted by the column's DisplayFormat.</summary>
         Public Function GetRowCellDisplayText(rowHandle As Integer, column As GridColumn) As String
             If column Is Nothing Then Return ""
             Return column.DisplayFormat.GetDisplayText(GetRowCellValue(rowHandle, column))
         End Function
 
-        Public Function GetRowCellDisplayText(rowHandle As Integer, fieldName As String) As String
-            Return GetRowCellDisplayText(rowHandle, Columns(fieldName))
-        End Function
-
-        ''' <summary>
-        ''' With MultiSelect and CheckBoxRowSelect: the ticked rows. With MultiSelect alone: the selected
-        ''' rows. Otherwise the focused row.
-        ''' </summary>
+        ''' <summary>With MultiSelect and CheckBoxRowSelect: the ticked rows. Otherwise the focused row.</summary>
         Public Function GetSelectedRows() As Integer()
-            If OptionsSelection.MultiSelect Then
-                If OptionsSelection.MultiSelectMode = GridMultiSelectMode.CheckBoxRowSelect Then
-                    Return Enumerable.Range(0, RowCount).Where(Function(h) _ticked.Contains(RowAt(h))).ToArray()
-                End If
-                If Ui IsNot Nothing AndAlso Ui.SelectedRows.Count > 0 Then
-                    Return Ui.SelectedRows.Cast(Of DataGridViewRow)().Select(Function(r) r.Index).OrderBy(Function(i) i).ToArray()
-                End If
+            If OptionsSelection.MultiSelect AndAlso OptionsSelection.MultiSelectMode = GridMultiSelectMode.CheckBoxRowSelect Then
+                Return Enumerable.Range(0, RowCount).Where(Function(h) _ticked.Contains(RowAt(h))).ToArray()
             End If
             Return If(_focused >= 0, {_focused}, New Integer() {})
         End Function
@@ -512,9 +495,6 @@ Namespace DevExpress.XtraGrid.Views.Grid
                 _ticked.Clear()
                 _rows = If(table Is Nothing, Nothing, New DataView(table))
                 _sort = If(_rows?.Sort, "")
-                If Columns.Count = 0 AndAlso table IsNot Nothing Then
-                    Columns.AddRange(table.Columns.Cast(Of DataColumn)().Select(Function(dc, i) New GridColumn With {.FieldName = dc.ColumnName, .Name = "col" & dc.ColumnName, .VisibleIndex = i}))
-                End If
                 BuildColumns()
             Finally
                 _busy = False
@@ -683,16 +663,6 @@ Namespace DevExpress.XtraGrid.Views.Grid
             Dim row = RowAt(e.RowIndex)
             If row Is Nothing Then Return
             If Not _ticked.Remove(row) Then _ticked.Add(row)
-            Ui.InvalidateRow(e.RowIndex)
-        End Sub
-
-        ' Setting a tick cell's Value (as a test may) ticks or unticks the row too.
-        Friend Sub OnCellValueChanged(e As DataGridViewCellEventArgs)
-            If _checkColumn Is Nothing OrElse e.ColumnIndex <> _checkColumn.Index OrElse e.RowIndex < 0 Then Return
-            Dim row = RowAt(e.RowIndex)
-            Dim v = Ui.Rows(e.RowIndex).Cells(e.ColumnIndex).Value
-            If row Is Nothing Then Return
-            If v IsNot Nothing AndAlso v IsNot DBNull.Value AndAlso CBool(v) Then _ticked.Add(row) Else _ticked.Remove(row)
             Ui.InvalidateRow(e.RowIndex)
         End Sub
 
