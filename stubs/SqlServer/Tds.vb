@@ -249,7 +249,7 @@ Public Class ParamReader
     Function Value() As Object
         Dim t = U8()
         Select Case t
-            Case &H26, &H68, &H6D, &H6E, &H6F, &H24 ' INTN BITN FLTN MONEYN DATETIMN GUID
+            Case &H26, &H68, &H6D, &H6F ' INTN BITN FLTN DATETIMN
                 U8()
                 Dim n = U8()
                 If n = 0 Then Return Nothing
@@ -260,31 +260,18 @@ Public Class ParamReader
                 Dim n = U8()
                 If n = 0 Then Return Nothing
                 Dim b = Take(n)
+                ' A .NET Decimal fills at most 96 of the 128 magnitude bits.
                 Dim mag(15) As Byte
                 Buffer.BlockCopy(b, 1, mag, 0, n - 1)
                 Dim lo = BitConverter.ToInt32(mag, 0), mid = BitConverter.ToInt32(mag, 4), hi = BitConverter.ToInt32(mag, 8)
-                If BitConverter.ToInt32(mag, 12) <> 0 Then
-                    Return CDbl(New System.Numerics.BigInteger(mag.Concat({CByte(0)}).ToArray())) / Math.Pow(10, scale) * If(b(0) = 0, -1, 1)
-                End If
                 Return CDbl(New Decimal(lo, mid, hi, b(0) = 0, CByte(scale)))
             Case &H28 ' DATEN
                 Dim n = U8()
                 If n = 0 Then Return Nothing
                 Return Sql.DateText(New DateTime(LittleEndian(Take(3), 0, 3) * TimeSpan.TicksPerDay))
-            Case &H29, &H2A, &H2B ' TIMEN DATETIME2N DATETIMEOFFSETN
-                Dim scale = U8()
-                Dim n = U8()
-                If n = 0 Then Return Nothing
-                Dim b = Take(n)
-                Dim tlen = If(t = &H29, n, If(t = &H2A, n - 3, n - 5))
-                Dim ticks = LittleEndian(b, 0, tlen) * CLng(Math.Pow(10, 7 - scale))
-                If t = &H29 Then Return New TimeSpan(ticks).ToString("hh\:mm\:ss", CultureInfo.InvariantCulture)
-                Dim d = New DateTime(LittleEndian(b, tlen, 3) * TimeSpan.TicksPerDay + ticks)
-                If t = &H2B Then d = d.AddMinutes(BitConverter.ToInt16(b, tlen + 3))
-                Return Sql.DateText(d)
-            Case &HE7, &HEF, &HA7, &HAF, &HA5, &HAD ' NVARCHAR NCHAR VARCHAR CHAR VARBINARY BINARY
+            Case &HE7, &HA7 ' NVARCHAR VARCHAR
                 Dim maxLen = U16()
-                Dim coll As Byte() = If(t = &HA5 OrElse t = &HAD, Nothing, Take(5))
+                Dim coll = Take(5)
                 Dim b As Byte()
                 If maxLen = &HFFFF Then
                     b = Plp()
@@ -293,11 +280,6 @@ Public Class ParamReader
                     b = If(n = &HFFFF, Nothing, Take(n))
                 End If
                 Return Chars(t, coll, b)
-            Case &H63, &H23, &H22 ' NTEXT TEXT IMAGE
-                Pos += 4
-                Dim coll As Byte() = If(t = &H22, Nothing, Take(5))
-                Dim n = BitConverter.ToInt32(M, Pos) : Pos += 4
-                Return Chars(If(t = &H63, &HE7, If(t = &H23, &HA7, &HA5)), coll, If(n < 0, Nothing, Take(n)))
             Case Else
                 Throw New NotSupportedException("parameter type 0x" & t.ToString("X2") & " is not supported by the SQL Server stand-in")
         End Select
@@ -317,8 +299,7 @@ Public Class ParamReader
 
     Private Shared Function Chars(t As Integer, coll As Byte(), b As Byte()) As Object
         If b Is Nothing Then Return Nothing
-        If t = &HE7 OrElse t = &HEF Then Return Encoding.Unicode.GetString(b)
-        If coll Is Nothing Then Return b
+        If t = &HE7 Then Return Encoding.Unicode.GetString(b)
         ' Code page from the collation: Turkish LCIDs use 1254, the rest 1252.
         Dim lcid = coll(0) Or (CInt(coll(1)) << 8) Or ((CInt(coll(2)) And &HF) << 16)
         Return Encoding.GetEncoding(If((lcid And &H3FF) = &H1F, 1254, 1252)).GetString(b)
@@ -333,15 +314,10 @@ Public Class ParamReader
                 Return BitConverter.ToInt64(b, 0)
             Case &H6D
                 Return If(b.Length = 4, CDbl(BitConverter.ToSingle(b, 0)), BitConverter.ToDouble(b, 0))
-            Case &H6E
-                If b.Length = 4 Then Return BitConverter.ToInt32(b, 0) / 10000.0
-                Return ((CLng(BitConverter.ToInt32(b, 0)) << 32) Or BitConverter.ToUInt32(b, 4)) / 10000.0
-            Case &H6F
+            Case Else ' DATETIMN
                 If b.Length = 4 Then Return Sql.DateText(New DateTime(1900, 1, 1).AddDays(BitConverter.ToUInt16(b, 0)).AddMinutes(BitConverter.ToUInt16(b, 2)))
                 Dim d = New DateTime(1900, 1, 1).AddDays(BitConverter.ToInt32(b, 0))
                 Return Sql.DateText(d.AddTicks(CLng(Math.Round(BitConverter.ToUInt32(b, 4) * 10000000.0 / 300 / 10000)) * 10000))
-            Case Else ' GUID
-                Return New Guid(b).ToString()
         End Select
     End Function
 End Class
