@@ -16,12 +16,6 @@ Namespace DevExpress.XtraBars
 
     Public Class ItemClickEventArgs
         Inherits EventArgs
-        Public Sub New(item As BarItem, link As Object)
-            Me.Item = item
-            Me.Link = link
-        End Sub
-        Public ReadOnly Property Item As BarItem
-        Public ReadOnly Property Link As Object
     End Class
 
     Public Class OptionsBar
@@ -96,7 +90,7 @@ Namespace DevExpress.XtraBars
 
         ''' <summary>Acts as a user's click: raises ItemClick when the item is enabled.</summary>
         Public Sub PerformClick()
-            If _enabled Then RaiseEvent ItemClick(Me, New ItemClickEventArgs(Me, Nothing))
+            If _enabled Then RaiseEvent ItemClick(Me, New ItemClickEventArgs())
         End Sub
 
         Friend Overridable Function CreateLink(inMenu As Boolean, style As BarItemPaintStyle) As ToolStripItem

@@ -264,13 +264,6 @@ Namespace DevExpress.XtraGrid.Views.Base
 
     Public Class FocusedRowObjectChangedEventArgs
         Inherits EventArgs
-        Public Sub New(focusedRowHandle As Integer, row As Object)
-            Me.FocusedRowHandle = focusedRowHandle
-            Me.Row = row
-        End Sub
-        Public ReadOnly Property FocusedRowHandle As Integer
-        ''' <summary>The focused DataRowView, or Nothing.</summary>
-        Public ReadOnly Property Row As Object
     End Class
 
     Public MustInherit Class BaseView
@@ -578,7 +571,7 @@ Namespace DevExpress.XtraGrid.Views.Grid
             _focused = rowHandle
             _focusedRow = row
             SyncCurrentCell()
-            If changed Then RaiseEvent FocusedRowObjectChanged(Me, New FocusedRowObjectChangedEventArgs(rowHandle, If(row Is Nothing, Nothing, _rows(rowHandle))))
+            If changed Then RaiseEvent FocusedRowObjectChanged(Me, New FocusedRowObjectChangedEventArgs())
         End Sub
 
         ''' <summary>Puts the DataGridView's current cell on the focused row.</summary>
