@@ -510,7 +510,7 @@ Namespace DevExpress.XtraGrid.Views.Grid
                         .ReadOnly = True, .SortMode = DataGridViewColumnSortMode.NotSortable, .Resizable = DataGridViewTriState.False}
                     ui.Columns.Add(_checkColumn)
                 End If
-                For Each c In Columns
+                For Each c In Columns.OrderBy(Function(k) If(k.Visible, k.VisibleIndex, Integer.MaxValue))
                     Dim field = BoundField(c.FieldName)
                     Dim isBool = field <> "" AndAlso _rows.Table.Columns(field).DataType Is GetType(Boolean)
                     Dim dc As DataGridViewColumn = If(isBool, New DataGridViewCheckBoxColumn(), New DataGridViewTextBoxColumn())
@@ -541,16 +541,9 @@ Namespace DevExpress.XtraGrid.Views.Grid
                 dc.HeaderText = c.GetCaption()
                 dc.Visible = c.Visible
             Next
-            Dim order = 0
-            If _checkColumn IsNot Nothing AndAlso _checkColumn.DataGridView Is ui Then
-                _checkColumn.DisplayIndex = 0
-                order = 1
-            End If
-            For Each c In VisibleColumns
-                If c.GridColumnUI Is Nothing OrElse c.GridColumnUI.DataGridView IsNot ui Then Continue For
-                c.GridColumnUI.DisplayIndex = order
-                order += 1
-            Next
+            ' Mono's DataGridView puts a column moved by DisplayIndex one place off, so the columns are added in display order.
+            Dim shown = ui.Columns.Cast(Of DataGridViewColumn)().Select(Function(d) TryCast(d.Tag, GridColumn)).Where(Function(c) c IsNot Nothing AndAlso c.View Is Me AndAlso c.Visible)
+            If Not shown.SequenceEqual(VisibleColumns.Where(Function(c) c.GridColumnUI?.DataGridView Is ui)) Then BuildColumns()
         End Sub
 
         Private Sub ApplyOptions()
