@@ -21,7 +21,7 @@ Public Class FrmExport
         ClientSize = New Size(424, 80)
         StartPosition = FormStartPosition.CenterParent
         DosyaEdit.Properties.Buttons.Add(New DevExpress.XtraEditors.Controls.EditorButton(DevExpress.XtraEditors.Controls.ButtonPredefines.Search))
-        DosyaEdit.Text = Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.MyDocuments), title & ".csv")
+        DosyaEdit.Text = Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.MyDocuments), String.Join("_", title.Split(Path.GetInvalidFileNameChars())) & ".csv")
         AddHandler DosyaEdit.ButtonClick, AddressOf DosyaSec
         Controls.AddRange({DosyaEdit, btnDisaVer, btnKapat})
     End Sub

@@ -13,9 +13,17 @@ Public Class DisaVerYazdirTest
         FisListesiTest.Fis("F3", #4/1/2026#, 1, 2, 2)
     End Sub
 
-    Private Shared Function DosyayaYaz(ByVal baslik As String, ByVal dosya As String) As List(Of String)
-        Ortam.Cevapla(baslik, "Dışa Ver", Sub(f) Ortam.Tumu(f).OfType(Of DevExpress.XtraEditors.ButtonEdit)().Single().Text = dosya)
-        Return Ortam.Cevapla(ObredexCommon.Islemler.ApplicationName, "OK")
+    ''' <summary>
+    ''' Answers FrmExport with the file name typed, or with the name it offers when none is given. The answer to
+    ''' its message also closes it, so a failed export is not pressed again.
+    ''' </summary>
+    Private Shared Function DosyayaYaz(ByVal baslik As String, Optional ByVal dosya As String = Nothing) As List(Of String)
+        Ortam.Cevapla(baslik, "Dışa Ver", Sub(f) If dosya IsNot Nothing Then Ortam.Tumu(f).OfType(Of DevExpress.XtraEditors.ButtonEdit)().Single().Text = dosya)
+        Return Ortam.Cevapla(ObredexCommon.Islemler.ApplicationName, "OK",
+            Sub(m)
+                Dim frm = Application.OpenForms.OfType(Of FrmExport)().Single()
+                frm.BeginInvoke(Sub() frm.Close())
+            End Sub)
     End Function
 
     <Test>
@@ -38,11 +46,11 @@ Public Class DisaVerYazdirTest
             StringAssert.StartsWith("K1;", satirlar(2))
             StringAssert.Contains(";""A;""""B"""""";", satirlar(2))
         End Using
-        dosya = Path.Combine(Path.GetTempPath(), "belletor-fis.csv")
+        dosya = Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.MyDocuments), "Çek_Senet Fiş Listesi.csv")
         Using frm As New FrmListCsnFis
             frm.Show()
             Ortam.Bekle()
-            DosyayaYaz("Çek/Senet Fiş Listesi", dosya)
+            DosyayaYaz("Çek/Senet Fiş Listesi")
             frm.btnDisaVer.PerformClick()
             Dim satirlar = File.ReadAllLines(dosya)
             Dim refNo = Array.IndexOf(satirlar(0).Split(";"c), "Fiş Ref.No")
