@@ -510,7 +510,7 @@ Namespace DevExpress.XtraGrid.Views.Grid
                         .ReadOnly = True, .SortMode = DataGridViewColumnSortMode.NotSortable, .Resizable = DataGridViewTriState.False}
                     ui.Columns.Add(_checkColumn)
                 End If
-                For Each c In Columns.OrderBy(Function(k) If(k.Visible, k.VisibleIndex, Integer.MaxValue))
+                For Each c In VisibleColumns.Concat(Columns.Where(Function(k) Not k.Visible))
                     Dim field = BoundField(c.FieldName)
                     Dim isBool = field <> "" AndAlso _rows.Table.Columns(field).DataType Is GetType(Boolean)
                     Dim dc As DataGridViewColumn = If(isBool, New DataGridViewCheckBoxColumn(), New DataGridViewTextBoxColumn())

@@ -27,7 +27,7 @@ Public Class FisListesiTest
             Fis("F5", #4/1/2026#, 1, 1, 1)
             frm.btnYenile.PerformClick()
             Assert.AreEqual("F5", frm.GridViewCekList.GetRowCellValue(0, "CSNFISREFNO"))
-            Dim gosterilen = frm.GridControl1.Controls.OfType(Of DataGridView)().Single().Columns.Cast(Of DataGridViewColumn)().
+            Dim gosterilen = Ortam.Izgara(frm.GridControl1).Columns.Cast(Of DataGridViewColumn)().
                 Where(Function(c) c.Visible AndAlso c.Tag IsNot Nothing).OrderBy(Function(c) c.DisplayIndex).Select(Function(c) c.HeaderText)
             Assert.AreEqual(frm.GridViewCekList.VisibleColumns.Select(Function(c) c.GetCaption()), gosterilen, "kolon sırası")
         End Using

@@ -111,7 +111,7 @@ Public Class Ortam
         kontrol.GetType().GetMethod(ad, Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(kontrol, {e})
     End Sub
 
-    Private Shared Function Izgara(ByVal grid As DevExpress.XtraGrid.GridControl) As DataGridView
+    Public Shared Function Izgara(ByVal grid As DevExpress.XtraGrid.GridControl) As DataGridView
         Return grid.Controls.OfType(Of DataGridView)().Single()
     End Function
 
