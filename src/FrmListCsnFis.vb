@@ -53,7 +53,7 @@ Public Class FrmListCsnFis
             ' empty one leaves the WHERE valid. Rows come newest date first, then by CSNFISKAYONC
             ' and CSNFISREFNO descending to break ties within a day.
             komut.CommandText = "Select CSNFISTAR,CSNFISKARTKOD,CSNFISKARTUNVAN,CSNFISEVRAKNO1,CSNFISREFNO,CSNFISTOP,CSNFISDOVTOP,CSNFISPOZKOD,CSNFISORTVADE,
-    (select CSNFTKOD FROM CSNFISTIP WITH(NOLOCK) WHERE CSNFTMODUL=5 AND CSNFTNO=CSNFISTIPI) AS FISTIP,CSNFISTIPI,
+    (select CSNFTKOD FROM " & Islemler.SirketName & "..CSNFISTIP WITH(NOLOCK) WHERE CSNFTMODUL=5 AND CSNFTNO=CSNFISTIPI) AS FISTIP,CSNFISTIPI,
     CSNFISDOVKOD,case CSNFISKARTTIP WHEN 1 THEN 'Cari' when 2 THEN 'Banka' else '-Boş-' end as CSNFISKARTTIP,
     CASE CSNFISVIRMANTIP WHEN 1 THEN 'Cari' when 2 then 'Banka' when 5 then 'Pozisyon' else '-Boş-' end CSNFISVIRMANTIP,CSNFISVIRMANKOD,CSNFISVIRMANADI
 
@@ -88,8 +88,8 @@ Public Class FrmListCsnFis
 *,
     'BIRIM' = CASE   WHEN CSNHARDOVTIP=1 THEN 'TL'  ELSE 'Döviz' END,
     CSKASILBORCLU,CSKASILKODU,CSKILKVERADI,CSKILKVERKODU,CSKSONHARPOZKOD
-    FROM CSNHAR WITH(NOLOCK)
-    left JOIN CSNKART WITH(NOLOCK) ON CSKPORTFOYNO=CSNHARCSKOD
+    FROM " & Islemler.SirketName & "..CSNHAR WITH(NOLOCK)
+    left JOIN " & Islemler.SirketName & "..CSNKART WITH(NOLOCK) ON CSKPORTFOYNO=CSNHARCSKOD
     WHERE CSNHARREFNO=@REFNO ORDER BY CSNHARSIRANO ASC"
                 ' Detail lines are matched to the focused slip by its CSNFISREFNO, trimmed, and
                 ' listed in CSNHARSIRANO order.
@@ -103,6 +103,8 @@ Public Class FrmListCsnFis
                 GridControl2.DataSource = ""
             End If
         Catch ex As Exception
+            GridControl2.DataSource = ""
+            Msg.Hata(ex)
         End Try
 
     End Sub

@@ -1,5 +1,6 @@
 Public Class FrmListCsnKartTip
     Private csnKartForm As FrmCsnKart
+    Private Msg As New ObredexCommon.Obredex.Editors.Messages(ObredexCommon.Islemler.ApplicationName)
 
     Public Sub New()
         ' This call is required by the designer.
@@ -42,7 +43,7 @@ Public Class FrmListCsnKartTip
             ' An exception skips this Close and leaves the dialog open.
             Me.Close()
         Catch ex As Exception
-
+            Msg.Hata(ex)
         End Try
 
     End Sub
@@ -64,7 +65,7 @@ Public Class FrmListCsnKartTip
 
             Me.Close()
         Catch ex As Exception
-
+            Msg.Hata(ex)
         End Try
 
 
@@ -87,7 +88,7 @@ Public Class FrmListCsnKartTip
 
             Me.Close()
         Catch ex As Exception
-
+            Msg.Hata(ex)
         End Try
 
     End Sub
@@ -109,7 +110,7 @@ Public Class FrmListCsnKartTip
 
             Me.Close()
         Catch ex As Exception
-
+            Msg.Hata(ex)
         End Try
 
 

@@ -209,8 +209,14 @@ Public Module Sql
 
     ''' <summary>Runs a T-SQL batch with the given parameters; stops at the first failing
     ''' statement, whose result then carries the error.</summary>
-    Function Execute(tsql As String, params As List(Of KeyValuePair(Of String, Object))) As List(Of StatementResult)
+    Function Execute(tsql As String, params As List(Of KeyValuePair(Of String, Object)), Optional db As String = Nothing) As List(Of StatementResult)
         Dim results As New List(Of StatementResult)
+        ' master holds no user table: a session on it reaches one only as database..TABLE.
+        Dim bare = Regex.Match(tsql, "\b(?:FROM|JOIN|INTO|UPDATE)\s+(?![\w\[\]]+\.\.)([A-Za-z_]\w*)", RegexOptions.IgnoreCase)
+        If bare.Success AndAlso String.Equals(db, "master", StringComparison.OrdinalIgnoreCase) Then
+            results.Add(New StatementResult With {.ErrorText = "Invalid object name '" & bare.Groups(1).Value & "'.", .ErrorNumber = 208})
+            Return results
+        End If
         SyncLock Gate
             Dim statements As List(Of String)
             Try

@@ -5,6 +5,7 @@ Public Class TdsSession
     Private ReadOnly Client As TcpClient
     Private ReadOnly Net As NetworkStream
     Private PacketSize As Integer = 4096
+    Private Database As String
     ' Turkish_CI_AS: LCID 0x041F, ignore case/kana/width; varchar parameters come in code page 1254.
     Private Shared ReadOnly Collation As Byte() = {&H1F, &H4, &HD0, &H0, &H0}
 
@@ -115,9 +116,9 @@ Public Class TdsSession
     Private Function Login(msg As Byte()) As TokenWriter
         Dim asked = BitConverter.ToInt32(msg, 8)
         Dim ib = BitConverter.ToUInt16(msg, 68), cch = BitConverter.ToUInt16(msg, 70)
-        Dim db = If(cch > 0, Encoding.Unicode.GetString(msg, ib, cch * 2), "master")
+        Database = If(cch > 0, Encoding.Unicode.GetString(msg, ib, cch * 2), "master")
         Dim w As New TokenWriter
-        w.EnvChange(1, db, "master")
+        w.EnvChange(1, Database, "master")
         w.B(&HE3) : w.U16(3 + Collation.Length) : w.B(7) : w.B(Collation.Length) : w.Bytes(Collation) : w.B(0)
         w.EnvChange(2, "us_english", "")
         ' LOGINACK: interface SQL, TDS 7.4, program name, version 12.0.2000.
@@ -145,7 +146,7 @@ Public Class TdsSession
         Dim p = SkipHeaders(msg)
         Dim text = Encoding.Unicode.GetString(msg, p, msg.Length - p)
         Dim w As New TokenWriter
-        WriteResults(w, Sql.Execute(text, Nothing), False)
+        WriteResults(w, Sql.Execute(text, Nothing, Database), False)
         Return w
     End Function
 
@@ -176,7 +177,7 @@ Public Class TdsSession
         Dim bare = proc.ToLowerInvariant().Replace("[", "").Replace("]", "").Replace("dbo.", "").Replace("sys.", "")
         If bare = "sp_executesql" AndAlso params.Count >= 1 Then
             Dim stmt = CStr(params(0).Value)
-            WriteResults(w, Sql.Execute(stmt, params.Skip(2).ToList()), True)
+            WriteResults(w, Sql.Execute(stmt, params.Skip(2).ToList(), Database), True)
         ElseIf bare = "sp_reset_connection" Then
             w.ReturnStatus(0) : w.Done(&HFE, 0, 0, 0)
         Else

@@ -52,6 +52,24 @@ Public Class FisListesiTest
     Public Sub OdaklananFisinSatirlariSiraNoSirasiylaVeSatirNumaralariyla()
         Ortam.Sql("INSERT INTO CSNKART (CSKPORTFOYNO, CSKASILBORCLU) VALUES ('K1', 'Şahin Ağaç')")
         Ortam.Sql("INSERT INTO CSNHAR (CSNHARREFNO, CSNHARSIRANO, CSNHARCSKOD, CSNHARDOVTIP) VALUES ('F2', 2, 'K2', 2), ('F2', 1, 'K1', 1), ('F3', 1, 'K3', 1)")
+        ' On a connection whose own database is another, the list and its lines still come from
+        ' the company database.
+        Dim baglanti = ObredexCommon.Islemler.Command.Connection.ConnectionString
+        ObredexCommon.Islemler.Command.Connection.ConnectionString = New SqlClient.SqlConnectionStringBuilder(baglanti) With {.InitialCatalog = "master"}.ToString()
+        Try
+            Using frm As New FrmListCsnFis
+                Dim hata = Ortam.Cevapla(ObredexCommon.Islemler.ApplicationName, "OK", sahip:=frm)
+                frm.Show()
+                Ortam.Bekle()
+                frm.GridViewCekList.FocusedRowHandle = 2
+                Ortam.Bekle()
+                Assert.IsEmpty(hata)
+                Assert.AreEqual("ÇEK GİRİŞ", frm.GridViewCekList.GetRowCellValue(0, "FISTIP"))
+                Assert.AreEqual({"Şahin Ağaç", ""}, Ortam.Kolon(frm.GridViewCekHarList, "CSKASILBORCLU"))
+            End Using
+        Finally
+            ObredexCommon.Islemler.Command.Connection.ConnectionString = baglanti
+        End Try
         Using frm As New FrmListCsnFis
             frm.Show()
             Ortam.Bekle()

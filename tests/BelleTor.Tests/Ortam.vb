@@ -60,15 +60,17 @@ Public Class Ortam
     ''' <summary>
     ''' Answers the next window titled baslik, as a user would: hazirla acts on it once, then its
     ''' button captioned dugme (if any) is pressed, again if the window was not ready for it, until
-    ''' the window is gone. Returns the list that receives the answered title.
+    ''' the window is gone, and no longer than sahip (if given) lives. Returns the list that receives
+    ''' the answered title.
     ''' </summary>
-    Public Shared Function Cevapla(ByVal baslik As String, ByVal dugme As String, Optional ByVal hazirla As Action(Of Form) = Nothing) As List(Of String)
+    Public Shared Function Cevapla(ByVal baslik As String, ByVal dugme As String, Optional ByVal hazirla As Action(Of Form) = Nothing, Optional ByVal sahip As Form = Nothing) As List(Of String)
         Dim cevaplanan As New List(Of String)
         Dim mesgul = False
         Dim zamanlayici As New Timer With {.Interval = 100}
         AddHandler zamanlayici.Tick,
             Sub()
                 If mesgul Then Return
+                If sahip IsNot Nothing AndAlso sahip.IsDisposed Then zamanlayici.Dispose() : Return
                 Dim f = Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(o) o.Text = baslik AndAlso o.Visible)
                 If f Is Nothing Then
                     If cevaplanan.Count > 0 Then zamanlayici.Dispose()
