@@ -212,10 +212,12 @@ Public Module Sql
     Function Execute(tsql As String, params As List(Of KeyValuePair(Of String, Object)), Optional db As String = Nothing) As List(Of StatementResult)
         Dim results As New List(Of StatementResult)
         ' master holds no user table: a session on it reaches one only as database..TABLE.
-        Dim bare = Regex.Match(tsql, "\b(?:FROM|JOIN|INTO|UPDATE)\s+(?![\w\[\]]+\.\.)([A-Za-z_]\w*)", RegexOptions.IgnoreCase)
-        If bare.Success AndAlso String.Equals(db, "master", StringComparison.OrdinalIgnoreCase) Then
-            results.Add(New StatementResult With {.ErrorText = "Invalid object name '" & bare.Groups(1).Value & "'.", .ErrorNumber = 208})
-            Return results
+        If String.Equals(db, "master", StringComparison.OrdinalIgnoreCase) Then
+            Dim bare = Regex.Match(tsql, "\b(?:FROM|JOIN|INTO|UPDATE)\s+(?![\w\[\]]+\.\.)([A-Za-z_]\w*)", RegexOptions.IgnoreCase)
+            If bare.Success Then
+                results.Add(New StatementResult With {.ErrorText = "Invalid object name '" & bare.Groups(1).Value & "'.", .ErrorNumber = 208})
+                Return results
+            End If
         End If
         SyncLock Gate
             Dim statements As List(Of String)
