@@ -1,3 +1,13 @@
+#Region " Imports "
+
+Imports DevExpress.XtraBars
+Imports DevExpress.XtraEditors
+Imports DevExpress.XtraGrid.Columns
+Imports DevExpress.XtraLayout
+
+
+#End Region
+
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Class FrmCsnFis
     Inherits DevExpress.XtraEditors.XtraForm
@@ -312,4 +322,24 @@ Partial Class FrmCsnFis
     Friend WithEvents GridColumn57 As DevExpress.XtraGrid.Columns.GridColumn
     Friend WithEvents GridColumn58 As DevExpress.XtraGrid.Columns.GridColumn
     Friend WithEvents GridColumn59 As DevExpress.XtraGrid.Columns.GridColumn
+    Private WithEvents gridControl1 As DevExpress.XtraGrid.GridControl
+    Public WithEvents gridView1 As DevExpress.XtraGrid.Views.Grid.GridView
+    Private WithEvents gridColumn2 As DevExpress.XtraGrid.Columns.GridColumn
+    Private WithEvents gridColumn3 As DevExpress.XtraGrid.Columns.GridColumn
+    Private WithEvents gridColumn4 As DevExpress.XtraGrid.Columns.GridColumn
+    Private WithEvents gridColumn5 As DevExpress.XtraGrid.Columns.GridColumn
+    Private WithEvents gridColumn6 As DevExpress.XtraGrid.Columns.GridColumn
+    Private WithEvents gridColumn7 As DevExpress.XtraGrid.Columns.GridColumn
+    Private WithEvents gridColumn8 As DevExpress.XtraGrid.Columns.GridColumn
+    Private WithEvents gridColumn9 As DevExpress.XtraGrid.Columns.GridColumn
+    Private WithEvents gridColumn10 As DevExpress.XtraGrid.Columns.GridColumn
+    Private WithEvents gridColumn11 As DevExpress.XtraGrid.Columns.GridColumn
+
+    Private WithEvents CSNFISOZKOD1 As DevExpress.XtraEditors.ButtonEdit
+    Private WithEvents CSNFISOZKOD2 As DevExpress.XtraEditors.ButtonEdit
+    Private WithEvents CSNFISOZKOD3 As DevExpress.XtraEditors.ButtonEdit
+    Private WithEvents CSNFISORTVADE As DevExpress.XtraEditors.ButtonEdit
+    Private WithEvents CSNFISISYKOD As DevExpress.XtraEditors.ButtonEdit
+    Private WithEvents CSNFISMASMER As DevExpress.XtraEditors.ButtonEdit
+    Private WithEvents CSNFISDISKOD As DevExpress.XtraEditors.ButtonEdit
 End Class

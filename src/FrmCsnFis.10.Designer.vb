@@ -1,4 +1,0 @@
-Partial Class FrmCsnFis
-    Inherits DevExpress.XtraEditors.XtraForm
-
-End Class
