@@ -9,7 +9,7 @@ Public Class FrmListCsnFis
     ''' Saved layouts for both grids and the splitter are keyed by the form name and user code. Any
     ''' failure here is ignored, so the form still opens.
     ''' </summary>
-    Private Sub frm_csnfis_liste_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub FrmListCsnFis_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Try
             Dim sv As New Obredex.Editors.SaveRestore(Islemler.LayoutPath, Islemler.KulKod)
             sv.EventObject(GridViewCekList, Name)
@@ -75,7 +75,7 @@ Public Class FrmListCsnFis
         End Try
     End Sub
 
-    Private Sub GridView1_FocusedRowObjectChanged(sender As Object, e As DevExpress.XtraGrid.Views.Base.FocusedRowObjectChangedEventArgs) Handles GridViewCekList.FocusedRowObjectChanged
+    Private Sub GridViewCekList_FocusedRowObjectChanged(sender As Object, e As DevExpress.XtraGrid.Views.Base.FocusedRowObjectChangedEventArgs) Handles GridViewCekList.FocusedRowObjectChanged
         Try
             ' A negative handle means no data row is focused, so the detail grid is cleared
             ' instead of queried.
@@ -123,21 +123,21 @@ Public Class FrmListCsnFis
         End Try
     End Sub
 
-    Private Sub BarButtonItem1_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnYenile.ItemClick
+    Private Sub btnYenile_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnYenile.ItemClick
         Try
             Call liste()
         Catch ex As Exception
         End Try
     End Sub
 
-    Private Sub BarButtonItem3_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnKapat.ItemClick
+    Private Sub btnKapat_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnKapat.ItemClick
         Try
             Close()
         Catch ex As Exception
         End Try
     End Sub
 
-    Private Sub BarButtonItem2_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnDisaVer.ItemClick
+    Private Sub btnDisaVer_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnDisaVer.ItemClick
         Try
             ' Only the slip list is exported, not the detail lines.
             Dim frm As New FrmExport(GridViewCekList, "Çek/Senet Fiş Listesi")
@@ -146,7 +146,7 @@ Public Class FrmListCsnFis
         End Try
     End Sub
 
-    Private Sub BarButtonItem1_ItemClick_1(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonItem1.ItemClick
+    Private Sub btnYazdir_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnYazdir.ItemClick
         ' Printing needs a focused slip row and passes the selected columns with CSNFISREFNO as
         ' the key field.
         If GridViewCekList.FocusedRowHandle >= 0 Then

@@ -21,7 +21,7 @@ Public Class FrmListCsnKart
 
     End Sub
 
-    Private Sub frm_csnkart_liste_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub FrmListCsnKart_Load(sender As Object, e As EventArgs) Handles MyBase.Load
 
 
         Try
@@ -51,7 +51,7 @@ Public Class FrmListCsnKart
         End Try
     End Sub
 
-    Private Sub BarButtonItem3_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnKapat.ItemClick
+    Private Sub btnKapat_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnKapat.ItemClick
         Try
             Close()
         Catch ex As Exception
@@ -59,7 +59,7 @@ Public Class FrmListCsnKart
         End Try
     End Sub
 
-    Private Sub BarButtonItem2_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnDisaVer.ItemClick
+    Private Sub btnDisaVer_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnDisaVer.ItemClick
         Try
             Dim frm As New FrmExport(GridView1, "Çek/Senet Kart Listesi")
             frm.Show()
@@ -68,7 +68,7 @@ Public Class FrmListCsnKart
         End Try
     End Sub
 
-    Private Sub BarButtonItem1_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnYenile.ItemClick
+    Private Sub btnYenile_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnYenile.ItemClick
         Try
             listele()
         Catch ex As Exception

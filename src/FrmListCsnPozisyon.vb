@@ -35,7 +35,7 @@ Public Class FrmListCsnPozisyon
         gctip = If(cgctip, String.Empty).Trim()
     End Sub
 
-    Private Sub frm_csnpozisyon_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub FrmListCsnPozisyon_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Me.Cursor = Cursors.WaitCursor
 
         Try

@@ -74,14 +74,14 @@ Public Class DisaVerYazdirTest
             frm.Show()
             Ortam.Bekle()
             frm.GridViewCekList.FocusedRowHandle = 1
-            frm.BarButtonItem1.PerformClick()
+            frm.btnYazdir.PerformClick()
             Dim baski = Application.OpenForms.OfType(Of FrmListDizaynTip)().Single()
             Assert.AreEqual({"F2"}, baski.Satirlar.Where(Function(s) s.StartsWith("CSNFISREFNO:")).Select(Function(s) s.Substring(13)).ToArray())
             baski.Close()
             frm.GridColumn2.Visible = False
             Ortam.Isaretle(frm.GridViewCekList, 0)
             Ortam.Isaretle(frm.GridViewCekList, 2)
-            frm.BarButtonItem1.PerformClick()
+            frm.btnYazdir.PerformClick()
             baski = Application.OpenForms.OfType(Of FrmListDizaynTip)().Single()
             Assert.AreEqual({"F3", "F1"}, baski.Satirlar.Where(Function(s) s.StartsWith("CSNFISREFNO:")).Select(Function(s) s.Substring(13)).ToArray())
             Assert.IsFalse(baski.Satirlar.Any(Function(s) s.StartsWith("CSNFISKARTKOD:")), "yalnız görünen kolonlar")
