@@ -29,16 +29,16 @@ Public Class FrmListCsnFis
             ' Index 0 lists all slips, 1 and 2 are customer and company cheques (CSNFISCSFLAG=1),
             ' and 3 and 4 are customer and company notes (CSNFISCSFLAG=2). With no item chosen the
             ' index is -1 and falls to Case Else, which also lists all slips.
-            Select Case RadioGroup1.SelectedIndex.ToString.Trim
-                Case "0"
+            Select Case RadioGroup1.SelectedIndex
+                Case 0
                     Sorgu = "" 'tüm fişler
-                Case "1"
+                Case 1
                     Sorgu = "AND CSNFISCSFLAG=1 AND CSNFISMFTIP=1"
-                Case "2"
+                Case 2
                     Sorgu = "AND CSNFISCSFLAG=1 AND CSNFISMFTIP=2"
-                Case "3"
+                Case 3
                     Sorgu = "AND CSNFISCSFLAG=2 AND CSNFISMFTIP=1"
-                Case "4"
+                Case 4
                     Sorgu = "AND CSNFISCSFLAG=2 AND CSNFISMFTIP=2"
                 Case Else
                     Sorgu = "" 'tüm fişler
@@ -111,11 +111,9 @@ Public Class FrmListCsnFis
 
     Public Sub indicator(sender As Object, e As DevExpress.XtraGrid.Views.Grid.RowIndicatorCustomDrawEventArgs) Handles GridViewCekHarList.CustomDrawRowIndicator
         Try
-            Dim View As DevExpress.XtraGrid.Views.Grid.GridView = CType(sender, DevExpress.XtraGrid.Views.Grid.GridView)
             If e.Info.IsRowIndicator And e.RowHandle >= 0 Then
                 ' Row handles start at 0, so handle 0 shows as 1.
                 e.Info.DisplayText = (e.RowHandle + 1).ToString()
-                Dim blTotal As Boolean = False
                 e.Appearance.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Near
             End If
         Catch ex As Exception

@@ -268,7 +268,7 @@ Public Class FrmListCsnKart
             ' Negative handles, such as the auto-filter row, are skipped, so only a real card row
             ' is printed.
             If GridView1.FocusedRowHandle >= 0 Then
-                Dim frm As FrmListDizaynTip = New FrmListDizaynTip(CType(5001, ObredexCommon.Obredex.Enums.Design.Moduller), GridView1.GetFocusedRowCellValue("CSKPORTFOYNO").ToString.Trim, "", "")
+                Dim frm As FrmListDizaynTip = New FrmListDizaynTip(ObredexCommon.Obredex.Enums.Design.Moduller.ÇekSenetKartı, GridView1.GetFocusedRowCellValue("CSKPORTFOYNO").ToString.Trim, "", "")
                 frm.Show()
             End If
         Catch ex As Exception
