@@ -1,6 +1,6 @@
 Imports BelleTor
 
-''' <summary>Job 1 and 13: the start opens the screen its first argument names, with the .config's settings.</summary>
+''' <summary>The start opens the screen its first argument names, with the .config's settings.</summary>
 Public Class BaslatTest
     <Test>
     Public Sub HerEkranAdiKendiEkraniniAcar()
