@@ -59,9 +59,9 @@ Public Class FrmListCsnFis
 
     FROM " & Islemler.SirketName & "..CSNFIS WITH (NOLOCK)  Where  1=1 " & Sorgu & " Order by CSNFIS.CSNFISTAR Desc,CSNFIS.CSNFISKAYONC Desc,CSNFIS.CSNFISREFNO Desc "
             Dim da As New SqlDataAdapter(komut)
-            Dim ds As New DataTable
-            da.Fill(ds)
-            GridControl1.DataSource = ds
+            Dim tablo As New DataTable
+            da.Fill(tablo)
+            GridControl1.DataSource = tablo
             If Baglan.State = ConnectionState.Open Then Baglan.Close()
         Catch ex As Exception
             Msg.Hata(ex)
@@ -95,9 +95,9 @@ Public Class FrmListCsnFis
                 ' listed in CSNHARSIRANO order.
                 komut.Parameters.AddWithValue("@REFNO", GridViewCekList.GetFocusedRowCellValue("CSNFISREFNO").ToString.Trim)
                 Dim dp As New SqlDataAdapter(komut)
-                Dim dss As New DataTable
-                dp.Fill(dss)
-                GridControl2.DataSource = dss
+                Dim tablo As New DataTable
+                dp.Fill(tablo)
+                GridControl2.DataSource = tablo
                 If Baglan.State = ConnectionState.Open Then Baglan.Close()
             Else
                 GridControl2.DataSource = ""

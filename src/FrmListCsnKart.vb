@@ -214,9 +214,9 @@ Public Class FrmListCsnKart
                     Cmd.Parameters.Add("@PozisyonKodu", SqlDbType.VarChar, 50).Value = seciliPozisyonKodu
                 End If
 
-                Using Dt As New SqlClient.SqlDataAdapter(Cmd)
+                Using Da As New SqlClient.SqlDataAdapter(Cmd)
                     Dim Table As New DataTable
-                    Dt.Fill(Table)
+                    Da.Fill(Table)
                     GridControl1.DataSource = Table
                     ' An empty result focuses no row, so the history grid would otherwise keep the
                     ' movements of a card no longer listed.
